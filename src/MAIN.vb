@@ -156,9 +156,9 @@ Public Class MAIN
             Vnos.TextBox3.Text = FormatNumber(DataRowView_Seznam("pivo"), 0)
             Vnos.TextBox4.Text = FormatNumber(DataRowView_Seznam("zgano"), 0)
         Else
-            Label19.Text = "oz (0,00 gal)"
-            Label20.Text = "oz (0,00 gal)"
-            Label21.Text = "oz (0,00 gal)"
+            Vnos.Label19.Text = "oz (0,00 gal)"
+            Vnos.Label20.Text = "oz (0,00 gal)"
+            Vnos.Label21.Text = "oz (0,00 gal)"
             ' The editor gets whole mL in metric mode and oz to two decimals otherwise.
             Vnos.TextBox2.Text = FormatNumber(DataRowView_Seznam("vino") * 0.0338, 2)
             Vnos.TextBox3.Text = FormatNumber(DataRowView_Seznam("pivo") * 0.0338, 2)

@@ -1,10 +1,4 @@
 Partial Module Statistike
-    Private Torek As Integer
-    Private Sreda As Integer
-    Private Cetrtek As Integer
-    Private Petek As Integer
-    Private Sobota As Integer
-    Private Nedelja As Integer
 
 #Region "Dnevi v Letu"
     ''' <summary>

@@ -1,4 +1,4 @@
-Module Statistike
+Partial Module Statistike
 
     ''' <summary>
     ''' Fills the level-statistics part of Statistike_Ogled for intoxication levels 1 to 5 from the

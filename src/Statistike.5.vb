@@ -1,17 +1,5 @@
 Partial Module Statistike
 
-    'Letni časi
-    Private Poletje As Integer
-    Private Jesen As Integer
-    Private Zima As Integer
-    Private Pivo_Pomlad As Decimal
-    Private Zgano_Pomlad As Decimal
-    Private Pivo_Poletje As Decimal
-    Private Zgano_Poletje As Decimal
-    Private Pivo_Jesen As Decimal
-    Private Zgano_Jesen As Decimal
-    Private Pivo_Zima As Decimal
-    Private Zgano_Zima As Decimal
 
     Public Sub Letni_Casi()
         With Statistike_Ogled

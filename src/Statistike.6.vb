@@ -1,9 +1,5 @@
 Partial Module Statistike
     
-    Dim Povprecje_Pivo As Decimal
-    Dim Povprecje_Zgano As Decimal
-    Dim Kolicina_Pijace_Pivo As Decimal
-    Dim Kolicina_Pijace_Zgano As Decimal
 
     ''' <summary>
     ''' Rebuilds the combined table from scratch on every call, replacing the previous one. Rows are
