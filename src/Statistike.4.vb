@@ -63,13 +63,13 @@ Partial Module Statistike
                 .Label107.Text = Sporocilo(24) & ": " & FormatNumber((S1_Vino / 100), 1) & " dL;  " & Sporocilo(25) & ": " & FormatNumber((S1_Pivo / 100), 1) & " dL;  " & Sporocilo(26) & ": " & FormatNumber((S1_Zgano / 100), 1) & " dL"
                 .Label122.Text = Sporocilo(24) & ": " & FormatNumber((S2_Vino / 100), 1) & " dL;  " & Sporocilo(25) & ": " & FormatNumber((S2_Pivo / 100), 1) & " dL;  " & Sporocilo(26) & ": " & FormatNumber((S2_Zgano / 100), 1) & " dL"
                 .Label126.Text = Sporocilo(24) & ": " & FormatNumber((S3_Vino / 100), 1) & " dL;  " & Sporocilo(25) & ": " & FormatNumber((S3_Pivo / 100), 1) & " dL;  " & Sporocilo(26) & ": " & FormatNumber((S3_Zgano / 100), 1) & " dL"
-                .Label127.Text = Sporocilo(24) & "; " & FormatNumber((S4_Vino / 100), 1) & " dL;  " & Sporocilo(25) & ": " & FormatNumber((S4_Pivo / 100), 1) & " dL;  " & Sporocilo(26) & ": " & FormatNumber((S4_Zgano / 100), 1) & " dL"
+                .Label127.Text = Sporocilo(24) & ": " & FormatNumber((S4_Vino / 100), 1) & " dL;  " & Sporocilo(25) & ": " & FormatNumber((S4_Pivo / 100), 1) & " dL;  " & Sporocilo(26) & ": " & FormatNumber((S4_Zgano / 100), 1) & " dL"
                 .Label115.Text = Sporocilo(24) & ": " & FormatNumber((S5_Vino / 100), 1) & " dL;  " & Sporocilo(25) & ": " & FormatNumber((S5_Pivo / 100), 1) & " dL;  " & Sporocilo(26) & ": " & FormatNumber((S5_Zgano / 100), 1) & " dL"
             Else
                 .Label107.Text = Sporocilo(24) & ": " & FormatNumber((S1_Vino / 29.57), 1) & " oz;  " & Sporocilo(25) & ": " & FormatNumber((S1_Pivo / 29.57), 1) & " oz;  " & Sporocilo(26) & ": " & FormatNumber((S1_Zgano / 29.57), 1) & " oz"
                 .Label122.Text = Sporocilo(24) & ": " & FormatNumber((S2_Vino / 29.57), 1) & " oz;  " & Sporocilo(25) & ": " & FormatNumber((S2_Pivo / 29.57), 1) & " oz;  " & Sporocilo(26) & ": " & FormatNumber((S2_Zgano / 29.57), 1) & " oz"
                 .Label126.Text = Sporocilo(24) & ": " & FormatNumber((S3_Vino / 29.57), 1) & " oz;  " & Sporocilo(25) & ": " & FormatNumber((S3_Pivo / 29.57), 1) & " oz;  " & Sporocilo(26) & ": " & FormatNumber((S3_Zgano / 29.57), 1) & " oz"
-                .Label127.Text = Sporocilo(24) & "; " & FormatNumber((S4_Vino / 29.57), 1) & " oz;  " & Sporocilo(25) & ": " & FormatNumber((S4_Pivo / 29.57), 1) & " oz;  " & Sporocilo(26) & ": " & FormatNumber((S4_Zgano / 29.57), 1) & " oz"
+                .Label127.Text = Sporocilo(24) & ": " & FormatNumber((S4_Vino / 29.57), 1) & " oz;  " & Sporocilo(25) & ": " & FormatNumber((S4_Pivo / 29.57), 1) & " oz;  " & Sporocilo(26) & ": " & FormatNumber((S4_Zgano / 29.57), 1) & " oz"
                 .Label115.Text = Sporocilo(24) & ": " & FormatNumber((S5_Vino / 29.57), 1) & " oz;  " & Sporocilo(25) & ": " & FormatNumber((S5_Pivo / 29.57), 1) & " oz;  " & Sporocilo(26) & ": " & FormatNumber((S5_Zgano / 29.57), 1) & " oz"
             End If
 

@@ -135,7 +135,9 @@ Partial Module Statistike
         Array.Clear(Meseci, 0, 12)
         Array.Clear(Meseci_Alkohol, 0, 12)
         Array.Clear(Vnosi_Dnevi, 0, 365)
-        Array.Clear(Stevilo_Zabav_v_Letih, 0, MAIN.ToolStripComboBox1.Items.Count)
+        ' The year list can grow after the module starts, so both are sized from it on every run.
+        ReDim Stevilo_Zabav_v_Letih(MAIN.ToolStripComboBox1.Items.Count - 1)
+        Stevilo_Let = MAIN.ToolStripComboBox1.Items.Count - 1
 
         Dim Tabela As DataTable
         ' With Skupne_Statistike set, the full table of all entries is loaded and used; otherwise

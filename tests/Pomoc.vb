@@ -5,6 +5,21 @@ Imports System.Threading
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
+''' <summary>All tests share one program; its windows are closed after the last one.</summary>
+<CollectionDefinition("Program")>
+Public Class Program_Zbirka
+    Implements ICollectionFixture(Of Zapiranje)
+End Class
+
+Public Class Zapiranje
+    Implements IDisposable
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Close()
+        Next
+    End Sub
+End Class
+
 ''' <summary>Starts the program afresh for each test, as a user's first start in an empty folder.</summary>
 Module Pomoc
     Public ReadOnly Mapa As String = AppDomain.CurrentDomain.BaseDirectory
@@ -24,9 +39,7 @@ Module Pomoc
     Public Sub Nov_Zagon()
         CultureInfo.DefaultThreadCurrentCulture = New CultureInfo("en-US")
         Thread.CurrentThread.CurrentCulture = CultureInfo.DefaultThreadCurrentCulture
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            f.Close()
-        Next
+        Call New Zapiranje().Dispose()
         SQLite.SQLiteConnection.ClearAllPools()
         For Each Datoteka In {"Baza.s3db", "drinkprog.dll"}
             File.Delete(Path.Combine(Mapa, Datoteka))

@@ -1,5 +1,6 @@
 Imports System.IO
 
+<Collection("Program")>
 Public Class ZagonTest
 
     <Fact>

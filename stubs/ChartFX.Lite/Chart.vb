@@ -109,7 +109,7 @@ Namespace SoftwareFX.ChartFX.Lite
         End Property
 
         ''' <summary>Fits the Y scale to the values: from 0 (or the lowest value below 0) to a round
-        ''' step above the highest one, in five steps.</summary>
+        ''' step above the highest one, in about five steps.</summary>
         Public Sub RecalcScale()
             Dim Najmanj As Double = 0, Najvec As Double = 0
             For Each v As Double In Vrednosti
@@ -118,7 +118,9 @@ Namespace SoftwareFX.ChartFX.Lite
                 Najvec = Math.Max(Najvec, v)
             Next
             If Najvec = Najmanj Then Najvec = Najmanj + 1
-            Dim Korak As Double = (Najvec - Najmanj) / 5
+            ' Room above the highest value for its label; no step finer than the labels' decimals.
+            Najvec += (Najvec - Najmanj) * 0.08
+            Dim Korak As Double = Math.Max((Najvec - Najmanj) / 5, Math.Pow(10, -AxisY.LabelsFormat.Decimals))
             Dim Red As Double = Math.Pow(10, Math.Floor(Math.Log10(Korak)))
             For Each m As Double In {1, 2, 2.5, 5, 10}
                 If m * Red >= Korak Then Korak = m * Red : Exit For
