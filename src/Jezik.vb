@@ -48,10 +48,10 @@ Module Jezik
             Jezik_Ogled.ListView1.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {New System.Windows.Forms.ColumnHeader, New System.Windows.Forms.ColumnHeader})
             For Each dira In diar1 'Zanka skozi vse datoteke.
                 ' Only file names starting with "lang_" count, and the match is case-sensitive.
-                If dira.ToString.StartsWith("lang_") Then
+                If dira.Name.StartsWith("lang_") Then
                     Ime_Jezika = Preberi_Opis_Jezika(dira.FullName)
                     ' Subitem 1 holds the file name. All entries use image 0.
-                    Dim Vnos1 As New ListViewItem(New String() {Ime_Jezika, dira.ToString}, 0)
+                    Dim Vnos1 As New ListViewItem(New String() {Ime_Jezika, dira.Name}, 0)
                     Vnos1.Font = New Font("Tahoma", 9, FontStyle.Bold)
                     Vnos1.SubItems(1).Font = New Font("Tahoma", 8, FontStyle.Regular)
                     Jezik_Ogled.ListView1.Items.AddRange(New ListViewItem() {Vnos1})

@@ -36,15 +36,17 @@ Module Pomoc
         End Get
     End Property
 
-    Public Sub Nov_Zagon()
+    Public Sub Nov_Zagon(Optional ByVal Prazna_Mapa As Boolean = True)
         CultureInfo.DefaultThreadCurrentCulture = New CultureInfo("en-US")
         Thread.CurrentThread.CurrentCulture = CultureInfo.DefaultThreadCurrentCulture
         Call New Zapiranje().Dispose()
-        SQLite.SQLiteConnection.ClearAllPools()
-        For Each Datoteka In {"Baza.s3db", "drinkprog.dll"}
-            File.Delete(Path.Combine(Mapa, Datoteka))
-        Next
-        Drink_Prog.My.MySettings.Default.Reset()
+        If Prazna_Mapa Then
+            SQLite.SQLiteConnection.ClearAllPools()
+            For Each Datoteka In {"Baza.s3db", "drinkprog.dll"}
+                File.Delete(Path.Combine(Mapa, Datoteka))
+            Next
+            Drink_Prog.My.MySettings.Default.Reset()
+        End If
         MAIN.Show()
         Application.DoEvents()
     End Sub
