@@ -62,7 +62,7 @@ Partial Class Jezik_Ogled
         'Label5
         '
         Me.Label5.AutoSize = False
-        Me.Label5.Text = "Label5"
+        Me.Label5.Text = ""
         Me.Label5.Location = New System.Drawing.Point(225, 30)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(300, 16)
@@ -71,7 +71,7 @@ Partial Class Jezik_Ogled
         'Label7
         '
         Me.Label7.AutoSize = False
-        Me.Label7.Text = "Label7"
+        Me.Label7.Text = ""
         Me.Label7.Location = New System.Drawing.Point(225, 50)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(300, 16)
@@ -88,7 +88,7 @@ Partial Class Jezik_Ogled
         'Label22
         '
         Me.Label22.AutoSize = False
-        Me.Label22.Text = "Label22"
+        Me.Label22.Text = ""
         Me.Label22.Location = New System.Drawing.Point(225, 190)
         Me.Label22.Name = "Label22"
         Me.Label22.Size = New System.Drawing.Size(300, 16)
@@ -113,9 +113,9 @@ Partial Class Jezik_Ogled
         'Button1
         '
         Me.Button1.Text = "Apply"
-        Me.Button1.Location = New System.Drawing.Point(339, 290)
+        Me.Button1.Location = New System.Drawing.Point(289, 290)
         Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(90, 25)
+        Me.Button1.Size = New System.Drawing.Size(140, 25)
         Me.Button1.TabIndex = 8
         '
         'Button2

@@ -146,7 +146,7 @@ Partial Class Nastavitve
         '
         Me.Label7.AutoSize = True
         Me.Label7.Text = "Glass"
-        Me.Label7.Location = New System.Drawing.Point(200, 155)
+        Me.Label7.Location = New System.Drawing.Point(245, 155)
         Me.Label7.Name = "Label7"
         Me.Label7.TabIndex = 11
         '
@@ -154,7 +154,7 @@ Partial Class Nastavitve
         '
         Me.Label8.AutoSize = True
         Me.Label8.Text = "Size"
-        Me.Label8.Location = New System.Drawing.Point(330, 155)
+        Me.Label8.Location = New System.Drawing.Point(375, 155)
         Me.Label8.Name = "Label8"
         Me.Label8.TabIndex = 12
         '
@@ -179,7 +179,7 @@ Partial Class Nastavitve
         '
         Me.TextBox5.Text = "0"
         Me.TextBox5.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.TextBox5.Location = New System.Drawing.Point(200, 174)
+        Me.TextBox5.Location = New System.Drawing.Point(245, 174)
         Me.TextBox5.Name = "TextBox5"
         Me.TextBox5.Size = New System.Drawing.Size(120, 21)
         Me.TextBox5.TabIndex = 15
@@ -188,7 +188,7 @@ Partial Class Nastavitve
         '
         Me.TextBox6.Text = "0"
         Me.TextBox6.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.TextBox6.Location = New System.Drawing.Point(330, 174)
+        Me.TextBox6.Location = New System.Drawing.Point(375, 174)
         Me.TextBox6.Name = "TextBox6"
         Me.TextBox6.Size = New System.Drawing.Size(80, 21)
         Me.TextBox6.TabIndex = 16
@@ -214,7 +214,7 @@ Partial Class Nastavitve
         '
         Me.TextBox8.Text = "0"
         Me.TextBox8.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.TextBox8.Location = New System.Drawing.Point(200, 201)
+        Me.TextBox8.Location = New System.Drawing.Point(245, 201)
         Me.TextBox8.Name = "TextBox8"
         Me.TextBox8.Size = New System.Drawing.Size(120, 21)
         Me.TextBox8.TabIndex = 19
@@ -223,7 +223,7 @@ Partial Class Nastavitve
         '
         Me.TextBox9.Text = "0"
         Me.TextBox9.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.TextBox9.Location = New System.Drawing.Point(330, 201)
+        Me.TextBox9.Location = New System.Drawing.Point(375, 201)
         Me.TextBox9.Name = "TextBox9"
         Me.TextBox9.Size = New System.Drawing.Size(80, 21)
         Me.TextBox9.TabIndex = 20
@@ -249,7 +249,7 @@ Partial Class Nastavitve
         '
         Me.TextBox11.Text = "0"
         Me.TextBox11.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.TextBox11.Location = New System.Drawing.Point(200, 228)
+        Me.TextBox11.Location = New System.Drawing.Point(245, 228)
         Me.TextBox11.Name = "TextBox11"
         Me.TextBox11.Size = New System.Drawing.Size(120, 21)
         Me.TextBox11.TabIndex = 23
@@ -258,7 +258,7 @@ Partial Class Nastavitve
         '
         Me.TextBox12.Text = "0"
         Me.TextBox12.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.TextBox12.Location = New System.Drawing.Point(330, 228)
+        Me.TextBox12.Location = New System.Drawing.Point(375, 228)
         Me.TextBox12.Name = "TextBox12"
         Me.TextBox12.Size = New System.Drawing.Size(80, 21)
         Me.TextBox12.TabIndex = 24
@@ -266,7 +266,7 @@ Partial Class Nastavitve
         'Button1
         '
         Me.Button1.Text = "Save"
-        Me.Button1.Location = New System.Drawing.Point(224, 270)
+        Me.Button1.Location = New System.Drawing.Point(270, 270)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(90, 25)
         Me.Button1.TabIndex = 25
@@ -274,14 +274,14 @@ Partial Class Nastavitve
         'Button2
         '
         Me.Button2.Text = "Cancel"
-        Me.Button2.Location = New System.Drawing.Point(320, 270)
+        Me.Button2.Location = New System.Drawing.Point(366, 270)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(90, 25)
         Me.Button2.TabIndex = 26
         '
         'Nastavitve
         '
-        Me.ClientSize = New System.Drawing.Size(424, 307)
+        Me.ClientSize = New System.Drawing.Size(470, 307)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.TextBox12)

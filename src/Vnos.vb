@@ -20,6 +20,12 @@ Public Class Vnos
             RadioButton1.Checked = True
         End If
         Osvezi_Enote()
+        Osvezi_Datum()
+    End Sub
+
+    ''' <summary>The chosen date is also written out beside the calendar.</summary>
+    Private Sub Osvezi_Datum() Handles MonthCalendar1.DateChanged
+        Label6.Text = Sporocilo(20) & ": " & MonthCalendar1.SelectionStart.ToLongDateString
     End Sub
 
     ''' <summary>

@@ -1,3 +1,6 @@
+Imports System.IO
+Imports System.Xml.Linq
+
 <Collection("Program")>
 Public Class JezikTest
 
@@ -37,6 +40,12 @@ Public Class JezikTest
         Assert.Equal("Datum", MAIN.DataGridView3.Columns(1).HeaderText)
         Assert.Equal(New Date(Date.Today.Year, 1, 1).DayOfWeek, CType(CInt(Baza.Tabela_Seznam.Rows(0)("dan_stevilka")), DayOfWeek))
         Assert.Contains(Baza.Tabela_Seznam.Rows(0)("dan_beseda"), {"Ponedeljek", "Torek", "Sreda", "Četrtek", "Petek", "Sobota", "Nedelja"})
+        ' The saved settings hold the choice and every other setting as it was.
+        Dim Shranjeno = XDocument.Load(Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "user.config", SearchOption.AllDirectories).Single(Function(d) d.Contains("xunit.console.exe_")))
+        Dim Vrednost = Function(Ime As String) Shranjeno.Descendants("setting").Single(Function(n) n.Attribute("name").Value = Ime).Element("value").Value.Trim()
+        Assert.Equal("lang_slo.s3db", Vrednost("Prog_Jezik_Datoteka"))
+        Assert.Equal("41,5", Vrednost("Prog_Drzavno_Povprecje_Vino"))
+        Assert.Equal("70", Vrednost("User_Teza"))
         Nov_Zagon(Prazna_Mapa:=False)
         Assert.Equal("lang_slo.s3db", Drink_Prog.My.MySettings.Default.Prog_Jezik_Datoteka)
         Assert.Equal("Leto:", MAIN.ToolStripLabel2.Text)

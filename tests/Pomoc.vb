@@ -45,7 +45,14 @@ Module Pomoc
             For Each Datoteka In {"Baza.s3db", "drinkprog.dll"}
                 File.Delete(Path.Combine(Mapa, Datoteka))
             Next
-            Drink_Prog.My.MySettings.Default.Reset()
+            ' No settings saved yet, as on a user's first start.
+            For Each Datoteka In Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "user.config", SearchOption.AllDirectories)
+                If Datoteka.Contains("xunit.console.exe_") Then File.Delete(Datoteka)
+            Next
+            Drink_Prog.My.MySettings.Default.Reload()
+        Else
+            ' The next start reads the settings that the last one saved.
+            Drink_Prog.My.MySettings.Default.Reload()
         End If
         MAIN.Show()
         Application.DoEvents()

@@ -130,7 +130,7 @@ INSERT INTO Language (id, text, text_description) VALUES
 (141, 'Metric (mL, L)', ''),
 (142, 'US (oz, gal)', ''),
 (143, 'Legal blood alcohol limit (g/kg)', ''),
-(144, 'National yearly average (L)', ''),
+(144, 'National average (L)', ''),
 (145, 'Usual glass', ''),
 (146, 'Glass size (mL)', ''),
 (147, 'Standard drink (mL of pure alcohol)', ''),

@@ -130,7 +130,7 @@ INSERT INTO Language (id, text, text_description) VALUES
 (141, 'Metrične (mL, L)', ''),
 (142, 'Ameriške (oz, gal)', ''),
 (143, 'Dovoljena vsebnost alkohola v krvi (g/kg)', ''),
-(144, 'Državno letno povprečje (L)', ''),
+(144, 'Državno povprečje (L)', ''),
 (145, 'Običajen kozarec', ''),
 (146, 'Velikost kozarca (mL)', ''),
 (147, 'Standardna pijača (mL čistega alkohola)', ''),
