@@ -1,5 +1,6 @@
 Partial Module Statistike
 
+    'Letni časi
 
     Public Sub Letni_Casi()
         With Statistike_Ogled

@@ -25,6 +25,7 @@ Public Class StatistikeTest
         MAIN.LetneStatistikeToolStripMenuItem.PerformClick()
         Assert.True(Okno.Visible)
         Assert.Equal("Statistics for the year 2026", Okno.Text)
+        Assert.True(Okno.LinkLabel1.Visible)
         ' 5 January and 21 December 2026 are Mondays, 20 March a Friday, 21 March and 4 July Saturdays.
         Assert.Equal("02x  [40.0 %]", Okno.Label55.Text)
         Assert.Equal("00x  [00.0 %]", Okno.Label56.Text)

@@ -250,6 +250,7 @@ Namespace SoftwareFX.ChartFX.Lite
                     If _Gallery = Gallery.Lines Then
                         Using p As New Pen(Barva_Tocke(s, -1, False), LineWidth)
                             If Prejsnja.HasValue Then g.DrawLine(p, Prejsnja.Value, New PointF(Sredina, Vrh))
+                            g.DrawEllipse(p, Sredina - 2, Vrh - 2, 4, 4)
                         End Using
                         Prejsnja = New PointF(Sredina, Vrh)
                     Else
