@@ -32,10 +32,10 @@ Public Class Jezik_Ogled
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        Process.Start("mailto:" & LinkLabel1.Text)
+        MAIN.Odpri_Naslov("mailto:" & LinkLabel1.Text)
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        Process.Start(LinkLabel2.Text)
+        MAIN.Odpri_Naslov(LinkLabel2.Text)
     End Sub
 End Class

@@ -18,6 +18,16 @@ Public Class MAIN
     Public Prog_Registracija As Boolean = False
     Public Prog_Registracija_User As String = ""
 
+    ' Mono's Process.Start(Naslov) opens no address on Linux (its shell-execute gives up before
+    ' the desktop's opener), so there the address goes to xdg-open, a program on PATH.
+    Public Sub Odpri_Naslov(ByVal Naslov As String)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", """" & Naslov & """")
+        Else
+            Process.Start(Naslov)
+        End If
+    End Sub
+
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Zagon = True
@@ -135,7 +145,7 @@ Public Class MAIN
     End Sub
 
     Private Sub ToolStripStatusLabel2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripStatusLabel2.Click
-        Process.Start(Prog_Page_URL)
+        Odpri_Naslov(Prog_Page_URL)
     End Sub
 
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
@@ -237,10 +247,10 @@ Public Class MAIN
     End Sub
 
     Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
-        Process.Start(Prog_Register_Info_URL)
+        Odpri_Naslov(Prog_Register_Info_URL)
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
-        Process.Start("http://www.partner-site.example")
+        Odpri_Naslov("http://www.partner-site.example")
     End Sub
 End Class

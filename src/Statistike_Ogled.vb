@@ -35,7 +35,6 @@ Partial Public Class Statistike_Ogled
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        ' Passing a URL to Process.Start opens it in the default browser.
-        Process.Start(MAIN.Prog_Register_Info_URL)
+        MAIN.Odpri_Naslov(MAIN.Prog_Register_Info_URL)
     End Sub
 End Class

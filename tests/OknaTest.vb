@@ -1,3 +1,5 @@
+Imports System.IO
+
 <Collection("Program")>
 Public Class OknaTest
 
@@ -44,5 +46,31 @@ Public Class OknaTest
         Assert.Equal("Unregistered copy", Okno.Label3.Text)
         Okno.Button1.PerformClick()
         Assert.False(Okno.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub Naslov_v_Vrstici_Stanja_Gre_v_xdg_open()
+        Nov_Zagon()
+        ' A stand-in xdg-open, first on PATH, appends the address it is given to a file.
+        Dim Mapa_Odpiralca = Path.Combine(Path.GetTempPath(), "xdg_" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(Mapa_Odpiralca)
+        Dim Zapis = Path.Combine(Mapa_Odpiralca, "naslovi.txt")
+        Dim Odpiralec = Path.Combine(Mapa_Odpiralca, "xdg-open")
+        File.WriteAllText(Odpiralec, "#!/bin/sh" & vbLf & "echo ""$1"" >> """ & Zapis & """" & vbLf)
+        Process.Start("chmod", "+x " & Odpiralec).WaitForExit()
+        Dim Pot = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", Mapa_Odpiralca & ":" & Pot)
+        Try
+            MAIN.ToolStripStatusLabel2.PerformClick()
+            Dim Konec = Date.Now.AddSeconds(10)
+            Do Until (File.Exists(Zapis) AndAlso File.ReadAllText(Zapis).EndsWith(vbLf)) OrElse Date.Now > Konec
+                Threading.Thread.Sleep(50)
+            Loop
+            Assert.Equal(MAIN.Prog_Page_URL & vbLf, File.ReadAllText(Zapis))
+            Assert.Contains(MAIN, Application.OpenForms.Cast(Of Form))
+        Finally
+            Environment.SetEnvironmentVariable("PATH", Pot)
+            Directory.Delete(Mapa_Odpiralca, True)
+        End Try
     End Sub
 End Class

@@ -1,4 +1,5 @@
 Imports System.Data.SQLite
+Imports Microsoft.Win32
 
 <Collection("Program")>
 Public Class VnosTest
@@ -109,5 +110,36 @@ Public Class VnosTest
     <Fact>
     Public Sub Filtriraj_SQL_Odstrani_Narekovaje()
         Assert.Equal("Its Petrs party", Baza.Filtriraj_SQL("It's Petr's party'"))
+    End Sub
+
+    <Fact>
+    Public Sub Pretvori_Stare_Podatke_iz_Registra()
+        Nov_Zagon()
+        Dim Stari_Kljuc = "Software\VB and VBA Program Settings\Drink Prog"
+        Try
+            ' The old version's log: one value a day, named by its date, the level digit then the note.
+            Using Kljuc = Registry.CurrentUser.CreateSubKey(Stari_Kljuc & "\2001")
+                Kljuc.SetValue("1/5/2001", "3rojstni dan")
+                Kljuc.SetValue("1/6/2001", "1")
+                Kljuc.SetValue("1/7/2001", "5zabava")
+            End Using
+            Using Kljuc = Registry.CurrentUser.CreateSubKey(Stari_Kljuc & "\Nastavitve")
+                Kljuc.SetValue("2001Vino", "900")
+                Kljuc.SetValue("2001Pivo", "3000")
+                Kljuc.SetValue("2001Zgano", "120")
+            End Using
+            Baza.Preveri_Leto("2001")
+            Assert.Equal({"Fertik - 3 vnosov"}, Sporocila(Sub() Baza.Pretvori_Stare_Podatke()))
+            Dim Vrstice_2001 = Vrstice(2001).Rows.Cast(Of DataRow).OrderBy(Function(v) v("datum").ToString).ToList()
+            Assert.Equal({"1/5/2001", "1/6/2001", "1/7/2001"}, Vrstice_2001.Select(Function(v) v("datum").ToString))
+            Assert.Equal({"5", "6", "0"}, Vrstice_2001.Select(Function(v) v("dan").ToString))
+            Assert.Equal({3L, 1L, 5L}, Vrstice_2001.Select(Function(v) CLng(v("stopnja"))))
+            Assert.Equal({"rojstni dan", "", "zabava"}, Vrstice_2001.Select(Function(v) v("opis").ToString))
+            For Each Vrstica In Vrstice_2001
+                Assert.Equal({300D, 1000D, 40D}, {CDec(Vrstica("vino")), CDec(Vrstica("pivo")), CDec(Vrstica("zgano"))})
+            Next
+        Finally
+            Registry.CurrentUser.DeleteSubKeyTree(Stari_Kljuc, False)
+        End Try
     End Sub
 End Class
