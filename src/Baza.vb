@@ -297,7 +297,13 @@ Znova:
             End If
 
             ' The entry goes into the table of its own date's year, which is created here if the
-            ' year list lacks it.
+            ' year list lacks it. An edited entry whose date leaves the selected year's table is
+            ' inserted into its new year's table and deleted from the old one.
+            Dim Staro_Leto As String = ""
+            If Uredi = True And Datum.Year.ToString <> MAIN.ToolStripComboBox1.SelectedItem Then
+                Staro_Leto = MAIN.ToolStripComboBox1.SelectedItem
+                Uredi = False
+            End If
             Preveri_Leto(Datum.Year)
 
             If conn.State = ConnectionState.Open Then conn.Close()
@@ -313,6 +319,11 @@ Znova:
                 cmd.CommandText = "UPDATE L_" & Datum.Year & " SET datum='" & Datum & "', dan='" & Dan & "', stopnja='" & Stopnja & "', vino='" & Zamenjaj(Vino) & "', pivo='" & Zamenjaj(Pivo) & "', zgano='" & Zamenjaj(Zgano) & "', opis='" & Filtriraj_SQL(Opis) & "' WHERE id='" & Vnos_ID & "';"
             End If
             cmd.ExecuteNonQuery()
+            If Staro_Leto <> "" Then
+                cmd.CommandText = "DELETE FROM L_" & Staro_Leto & " WHERE id=@id;"
+                cmd.Parameters.AddWithValue("@id", Vnos_ID)
+                cmd.ExecuteNonQuery()
+            End If
 
             ' The list reloads the selected year, not the year of the saved date.
             Nalozi_Seznam_Dni(MAIN.ToolStripComboBox1.SelectedItem)
@@ -367,38 +378,46 @@ Znova:
         ' CreateSubKey opens the key or creates it empty. Its value names are read as dates.
         Kljuc = regKey.CreateSubKey("Software\VB and VBA Program Settings\Drink Prog\" & Leto)
         Dim Array As System.Array = Kljuc.GetValueNames
+        Kljuc.Close()
 
         Kljuc = regKey.CreateSubKey("Software\VB and VBA Program Settings\Drink Prog\Nastavitve")
 
         ' The registry holds one total per drink for the year. Dividing it by the number of dated
         ' values gives every day the same share, so a total of 3000 over 100 dates gives 30 per
-        ' day.
-        Dim Vino As Decimal = Kljuc.GetValue(Leto & "Vino") / Array.Length
-        Dim Pivo As Decimal = Kljuc.GetValue(Leto & "Pivo") / Array.Length
-        Dim Zgano As Decimal = Kljuc.GetValue(Leto & "Zgano") / Array.Length
+        ' day. With no dated values nothing is imported, and the divisor stays 1.
+        Dim Vino As Decimal = Kljuc.GetValue(Leto & "Vino") / Math.Max(Array.Length, 1)
+        Dim Pivo As Decimal = Kljuc.GetValue(Leto & "Pivo") / Math.Max(Array.Length, 1)
+        Dim Zgano As Decimal = Kljuc.GetValue(Leto & "Zgano") / Math.Max(Array.Length, 1)
+        Kljuc.Close()
 
         Kljuc = regKey.CreateSubKey("Software\VB and VBA Program Settings\Drink Prog\" & Leto)
         Dim Opis As String = ""
 
-        If conn.State = ConnectionState.Open Then conn.Close()
-        conn.ConnectionString = "Data Source=" & MAIN.Prog_Baza & ";New=False;Version=3;UTF8Encoding=True;"
+        Try
+            If conn.State = ConnectionState.Open Then conn.Close()
+            conn.ConnectionString = "Data Source=" & MAIN.Prog_Baza & ";New=False;Version=3;UTF8Encoding=True;"
 
-        conn.Open()
-        cmd = conn.CreateCommand
+            conn.Open()
+            cmd = conn.CreateCommand
 
-        For Dan As Integer = 0 To Array.Length - 1
-            Datum = Array(Dan)
-            Stevilka_dneva = Datum.DayOfWeek
-            Podatek = Kljuc.GetValue(Array(Dan))
+            For Dan As Integer = 0 To Array.Length - 1
+                Datum = Array(Dan)
+                Stevilka_dneva = Datum.DayOfWeek
+                Podatek = Kljuc.GetValue(Array(Dan))
 
-            ' The first character of each registry value is the stopnja digit and the rest is the
-            ' note. An empty value makes Remove throw.
-            Datum_Stopnja = Podatek.Remove(1, Podatek.Length - 1)
-            Podatek = Podatek.Remove(0, 1)
+                ' The first character of each registry value is the stopnja digit and the rest is the
+                ' note. An empty value makes Remove throw.
+                Datum_Stopnja = Podatek.Remove(1, Podatek.Length - 1)
+                Podatek = Podatek.Remove(0, 1)
 
-            cmd.CommandText = "INSERT INTO L_" & Leto & " (datum, dan, stopnja, vino, pivo, zgano, opis) " & "VALUES ('" & Datum & "', '" & Stevilka_dneva & "', '" & Datum_Stopnja & "', '" & Zamenjaj(Vino) & "', '" & Zamenjaj(Pivo) & "', '" & Zamenjaj(Zgano) & "', '" & Filtriraj_SQL(Podatek) & "');"
-            cmd.ExecuteNonQuery()
-        Next
+                cmd.CommandText = "INSERT INTO L_" & Leto & " (datum, dan, stopnja, vino, pivo, zgano, opis) " & "VALUES ('" & Datum & "', '" & Stevilka_dneva & "', '" & Datum_Stopnja & "', '" & Zamenjaj(Vino) & "', '" & Zamenjaj(Pivo) & "', '" & Zamenjaj(Zgano) & "', '" & Filtriraj_SQL(Podatek) & "');"
+                cmd.ExecuteNonQuery()
+            Next
+        Finally
+            Kljuc.Close()
+            cmd.Dispose()
+            conn.Close()
+        End Try
 
         MsgBox("Fertik - " & Array.Length & " vnosov", MsgBoxStyle.Information)
     End Sub

@@ -200,8 +200,9 @@ Module Jezik
             testLabel.Visible = False
 
             testLabel.Text = Sporocilo(24)
-            ' Dolzina_Pijace_Max is never reset here, so it keeps the widest value from every
-            ' load.
+            ' Dolzina_Pijace_Max starts again from 0 on every load, so it holds the widest text of
+            ' the language loaded last.
+            Dolzina_Pijace_Max = 0
             If testLabel.Width > Dolzina_Pijace_Max Then Dolzina_Pijace_Max = testLabel.Width
 
             testLabel.Text = Sporocilo(25)
@@ -210,6 +211,7 @@ Module Jezik
             testLabel.Text = Sporocilo(26)
             If testLabel.Width > Dolzina_Pijace_Max Then Dolzina_Pijace_Max = testLabel.Width
             Dolzina_Pijace_Max += 4
+            testLabel.Dispose()
 
         Catch ex As Exception
             MsgBox("Error loading the Language file: " & Jezik & System.Environment.NewLine & System.Environment.NewLine & "Make sure that the file is located in the \lang directory." & System.Environment.NewLine & "You can get a new language file if you visit www.languages.example." & System.Environment.NewLine & System.Environment.NewLine & ex.ToString, MsgBoxStyle.Critical)

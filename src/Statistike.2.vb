@@ -137,34 +137,35 @@ Partial Module Statistike
             .Label16.Left = .Label21.Left
             ' In combined mode the totals span Stevilo_Let years, so they are first reduced to one
             ' year. Dividing by 36500 is 365 days times 100 mL per dL. Example: 73,000 mL in a
-            ' year gives 2.00 dL a day.
+            ' year gives 2.00 dL a day, or 6.76 oz at 0.2957 dL per oz. The pure alcohol takes the
+            ' daily mL, the total divided by 365.
             If Skupne_Statistike = False Then
-                Temp_C_A_Vino = CDec((((Vino_Skupaj / 36500) * Cisti_Alkohol_Vino / 1000) / 0.785))
-                Temp_C_A_Pivo = CDec((((Pivo_Skupaj / 36500) * Cisti_Alkohol_Pivo / 1000) / 0.785))
-                Temp_C_A_Zgano = CDec((((Zgano_Skupaj / 36500) * Cisti_Alkohol_Zgano / 1000) / 0.785))
+                Temp_C_A_Vino = CDec((((Vino_Skupaj / 365) * Cisti_Alkohol_Vino / 1000) / 0.785))
+                Temp_C_A_Pivo = CDec((((Pivo_Skupaj / 365) * Cisti_Alkohol_Pivo / 1000) / 0.785))
+                Temp_C_A_Zgano = CDec((((Zgano_Skupaj / 365) * Cisti_Alkohol_Zgano / 1000) / 0.785))
                 If Metricni_Sistem = True Then
                     .Label21.Text = FormatNumber(Vino_Skupaj / 36500, 2) & " dL"
                     .Label19.Text = FormatNumber(Pivo_Skupaj / 36500, 2) & " dL"
                     .Label16.Text = FormatNumber(Zgano_Skupaj / 36500, 2) & " dL"
                 Else
-                    .Label21.Text = FormatNumber((Vino_Skupaj / 36500) / 2.957, 2) & " oz"
-                    .Label19.Text = FormatNumber((Pivo_Skupaj / 36500) / 2.957, 2) & " oz"
-                    .Label16.Text = FormatNumber((Zgano_Skupaj / 36500) / 2.957, 2) & " oz"
+                    .Label21.Text = FormatNumber((Vino_Skupaj / 36500) / 0.2957, 2) & " oz"
+                    .Label19.Text = FormatNumber((Pivo_Skupaj / 36500) / 0.2957, 2) & " oz"
+                    .Label16.Text = FormatNumber((Zgano_Skupaj / 36500) / 0.2957, 2) & " oz"
                 End If
             Else
-                ' This is the same per-year reduction as the daily volumes above, so the pure
-                ' alcohol matches the displayed daily amounts.
-                Temp_C_A_Vino = CDec((((((Vino_Skupaj / Stevilo_Let) / 36500) * Cisti_Alkohol_Vino) / 1000) / 0.785))
-                Temp_C_A_Pivo = CDec((((((Pivo_Skupaj / Stevilo_Let) / 36500) * Cisti_Alkohol_Pivo) / 1000) / 0.785))
-                Temp_C_A_Zgano = CDec((((((Zgano_Skupaj / Stevilo_Let) / 36500) * Cisti_Alkohol_Zgano) / 1000) / 0.785))
+                ' This is the same per-year reduction as above, so the pure alcohol matches the
+                ' displayed daily amounts.
+                Temp_C_A_Vino = CDec((((((Vino_Skupaj / Stevilo_Let) / 365) * Cisti_Alkohol_Vino) / 1000) / 0.785))
+                Temp_C_A_Pivo = CDec((((((Pivo_Skupaj / Stevilo_Let) / 365) * Cisti_Alkohol_Pivo) / 1000) / 0.785))
+                Temp_C_A_Zgano = CDec((((((Zgano_Skupaj / Stevilo_Let) / 365) * Cisti_Alkohol_Zgano) / 1000) / 0.785))
                 If Metricni_Sistem = True Then
                     .Label21.Text = FormatNumber((Vino_Skupaj / Stevilo_Let) / 36500, 2) & " dL"
                     .Label19.Text = FormatNumber((Pivo_Skupaj / Stevilo_Let) / 36500, 2) & " dL"
                     .Label16.Text = FormatNumber((Zgano_Skupaj / Stevilo_Let) / 36500, 2) & " dL"
                 Else
-                    .Label21.Text = FormatNumber((Vino_Skupaj / Stevilo_Let) / 36500 / 2.957, 2) & " oz"
-                    .Label19.Text = FormatNumber((Pivo_Skupaj / Stevilo_Let) / 36500 / 2.957, 2) & " oz"
-                    .Label16.Text = FormatNumber((Zgano_Skupaj / Stevilo_Let) / 36500 / 2.957, 2) & " oz"
+                    .Label21.Text = FormatNumber((Vino_Skupaj / Stevilo_Let) / 36500 / 0.2957, 2) & " oz"
+                    .Label19.Text = FormatNumber((Pivo_Skupaj / Stevilo_Let) / 36500 / 0.2957, 2) & " oz"
+                    .Label16.Text = FormatNumber((Zgano_Skupaj / Stevilo_Let) / 36500 / 0.2957, 2) & " oz"
                 End If
             End If
             If Metricni_Sistem = True Then

@@ -134,7 +134,7 @@ Partial Module Statistike
 
         Array.Clear(Meseci, 0, 12)
         Array.Clear(Meseci_Alkohol, 0, 12)
-        Array.Clear(Vnosi_Dnevi, 0, 365)
+        Array.Clear(Vnosi_Dnevi, 0, 366)
         ' The year list can grow after the module starts, so both are sized from it on every run.
         ReDim Stevilo_Zabav_v_Letih(MAIN.ToolStripComboBox1.Items.Count - 1)
         Stevilo_Let = MAIN.ToolStripComboBox1.Items.Count - 1
@@ -155,6 +155,7 @@ Partial Module Statistike
 
         ' Every statistic is gathered in this one pass over the rows; averages are only formed
         ' after it ends.
+        Dim Leto_Razmaka As Integer = 0
         For Each r As DataRow In Tabela.Rows
             'Popito vsega
             Vino_Skupaj += r("vino")
@@ -175,7 +176,9 @@ Partial Module Statistike
             Razmak_med_Zabavami_2 = CDate(r("datum")).DayOfYear
             ' Gaps are measured between consecutive rows in table order. Razmak_med_Zabavami_1
             ' holds the previous row's day of year, so rows on day 10 and day 25 give 15. For the
-            ' first row the gap is measured from 0.
+            ' first row of each year the gap is measured from 0, as days of year restart with it.
+            If CDate(r("datum")).Year <> Leto_Razmaka Then Razmak_med_Zabavami_1 = 0
+            Leto_Razmaka = CDate(r("datum")).Year
             If Maksimalni_Razmak_med_Zabavami < Razmak_med_Zabavami_2 - Razmak_med_Zabavami_1 Then Maksimalni_Razmak_med_Zabavami = Razmak_med_Zabavami_2 - Razmak_med_Zabavami_1
             If Minimalni_Razmak_med_Zabavami > Razmak_med_Zabavami_2 - Razmak_med_Zabavami_1 Then Minimalni_Razmak_med_Zabavami = Razmak_med_Zabavami_2 - Razmak_med_Zabavami_1
             Razmak_med_Zabavami_1 = CDate(r("datum")).DayOfYear

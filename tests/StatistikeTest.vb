@@ -41,6 +41,8 @@ Public Class StatistikeTest
         Assert.Equal("170 days", Okno.Label156.Text)
         Assert.Equal("Average level: 3.0", Okno.Label79.Text)
         Assert.StartsWith("Wine: 1.0 dL;  Beer: 0.0 dL;", Okno.Label127.Text)
+        ' A day's share of 600 mL of wine a year at 10 %: 1.64 mL, 0.209 mL of pure alcohol.
+        Assert.Equal("0.209 mL  [0.02 standard drinks]", Okno.Label184.Text)
         Okno.Close()
     End Sub
 
@@ -53,6 +55,8 @@ Public Class StatistikeTest
         Assert.Equal({"Overall statistics are available in the registered version only."}, Odgovori)
         Assert.False(Drink_Prog.My.MyProject.Forms.m_Statistike_Ogled IsNot Nothing AndAlso Okno.Visible)
         Statistike.Skupne_Statistike = True
+        Drink_Prog.My.MySettings.Default.Prog_Metricni_Sistem = False
+        Statistike.Osvezi_Nastavitve()
         Okno.Show()
         Assert.Equal("Statistics for the last 2 years", Okno.Text)
         Assert.Equal(6, Statistike.Tabela_Skupni_Vnosi.Rows.Count)
@@ -60,6 +64,12 @@ Public Class StatistikeTest
         Assert.Equal({"2024", "2025"}, {Okno.Chart13.Legend(0), Okno.Chart13.Legend(1)})
         Assert.Equal({1.0, 5.0}, {Okno.Chart13.Value(0, 0), Okno.Chart13.Value(0, 1)})
         Assert.Equal("02x  [33.3 %]", Okno.Label61.Text)
+        ' Each year's gaps are its own: the turn from 2025 back to 2024 gives no negative gap.
+        Assert.Equal("01 days", Okno.Label157.Text)
+        Assert.Equal("170 days", Okno.Label156.Text)
+        ' A day's beer over 2 years: 1500 mL / 2 / 365 = 2.05 mL = 0.07 oz.
+        Assert.Equal("0.07 oz", Okno.Label19.Text)
+        Assert.Equal("0.005 oz  [0.01 standard drinks]", Okno.Label184.Text)
         Okno.Close()
     End Sub
 
@@ -68,10 +78,14 @@ Public Class StatistikeTest
         Nov_Zagon()
         Okno.Close()
         Dodaj_Vnos(New Date(2023, 2, 14), 3, "100", "330", "0")
+        Drink_Prog.My.MySettings.Default.Prog_Metricni_Sistem = False
+        Statistike.Osvezi_Nastavitve()
         MAIN.ToolStripComboBox1.SelectedItem = "2023"
         MAIN.LetneStatistikeToolStripMenuItem.PerformClick()
         Assert.Equal("Statistics for the year 2023", Okno.Text)
         Assert.Equal("01x  [100.0 %]", Okno.Label138.Text)
+        ' 330 mL of beer a year is 0.90 mL, 0.03 oz, a day.
+        Assert.Equal("0.03 oz", Okno.Label19.Text)
         Okno.Close()
     End Sub
 End Class

@@ -52,6 +52,12 @@ Public Class VnosTest
         Assert.Equal(1, Tabela.Rows.Count)
         Assert.Equal(330L, Tabela.Rows(0)("pivo"))
         Assert.Equal(4L, Tabela.Rows(0)("stopnja"))
+        ' A date in another year moves the entry to that year's table.
+        MAIN.ToolStripButton2.PerformClick()
+        Vnos.MonthCalendar1.SetDate(New Date(Date.Today.Year - 1, 3, 1))
+        Vnos.Button1.PerformClick()
+        Assert.Equal(0, Vrstice(Date.Today.Year).Rows.Count)
+        Assert.Equal(330L, Vrstice(Date.Today.Year - 1).Rows(0)("pivo"))
     End Sub
 
     <Fact>
