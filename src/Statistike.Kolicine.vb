@@ -45,19 +45,13 @@ Partial Module Statistike
             Temp_C_A_Pivo = CDec(((Pivo_Skupaj * Cisti_Alkohol_Pivo / 1000) / 0.785))
             Temp_C_A_Zgano = CDec(((Zgano_Skupaj * Cisti_Alkohol_Zgano / 1000) / 0.785))
             If Metricni_Sistem = True Then
-                Dim Temp_Vino As String = FormatNumber(Temp_C_A_Vino, 2) & " L"
-                Dim Temp_Pivo As String = FormatNumber(Temp_C_A_Pivo, 2) & " L"
-                Dim Temp_Zgano As String = FormatNumber(Temp_C_A_Zgano, 2) & " L"
-                .Label140.Text = Temp_Vino
-                .Label141.Text = Temp_Pivo
-                .Label142.Text = Temp_Zgano
+                .Label140.Text = FormatNumber(Temp_C_A_Vino, 2) & " L"
+                .Label141.Text = FormatNumber(Temp_C_A_Pivo, 2) & " L"
+                .Label142.Text = FormatNumber(Temp_C_A_Zgano, 2) & " L"
             Else
-                Dim Temp_Vino As String = FormatNumber(Temp_C_A_Vino * 2.113, 2) & " pt"
-                Dim Temp_Pivo As String = FormatNumber(Temp_C_A_Pivo * 2.113, 2) & " pt"
-                Dim Temp_Zgano As String = FormatNumber(Temp_C_A_Zgano * 2.113, 2) & " pt"
-                .Label140.Text = Temp_Vino
-                .Label141.Text = Temp_Pivo
-                .Label142.Text = Temp_Zgano
+                .Label140.Text = FormatNumber(Temp_C_A_Vino * 2.113, 2) & " pt"
+                .Label141.Text = FormatNumber(Temp_C_A_Pivo * 2.113, 2) & " pt"
+                .Label142.Text = FormatNumber(Temp_C_A_Zgano * 2.113, 2) & " pt"
             End If
             ' Litres × 1000 gives mL, which is then divided by Standardna_Pijaca, so
             ' Standardna_Pijaca is taken as mL of pure alcohol per standard drink. Example: 12.74
@@ -67,11 +61,9 @@ Partial Module Statistike
             .Label141.Text = .Label141.Text & "  [" & FormatNumber(Temp_C_A_Pivo * 1000 / Standardna_Pijaca, 1) & " " & Jezik.Sporocilo(155) & "]"
             .Label142.Text = .Label142.Text & "  [" & FormatNumber(Temp_C_A_Zgano * 1000 / Standardna_Pijaca, 1) & " " & Jezik.Sporocilo(155) & "]"
             If Metricni_Sistem = True Then
-                Dim Vmes_R As String = FormatNumber(Temp_C_A_Vino + Temp_C_A_Pivo + Temp_C_A_Zgano, 2) & " L"
-                .Label212.Text = Vmes_R
+                .Label212.Text = FormatNumber(Temp_C_A_Vino + Temp_C_A_Pivo + Temp_C_A_Zgano, 2) & " L"
             Else
-                Dim Vmes_R As String = FormatNumber((Temp_C_A_Vino + Temp_C_A_Pivo + Temp_C_A_Zgano) * 2.113, 2) & " pt"
-                .Label212.Text = Vmes_R
+                .Label212.Text = FormatNumber((Temp_C_A_Vino + Temp_C_A_Pivo + Temp_C_A_Zgano) * 2.113, 2) & " pt"
             End If
             .Label212.Text = .Label212.Text & "  [" & FormatNumber(((Temp_C_A_Vino + Temp_C_A_Pivo + Temp_C_A_Zgano) * 1000) / Standardna_Pijaca, 1) & " " & Jezik.Sporocilo(155) & "]"
 
@@ -102,30 +94,22 @@ Partial Module Statistike
             Temp_C_A_Pivo = CDec((((Pivo_Skupaj / Vnosi) * Cisti_Alkohol_Pivo / 1000) / 0.785))
             Temp_C_A_Zgano = CDec((((Zgano_Skupaj / Vnosi) * Cisti_Alkohol_Zgano / 1000) / 0.785))
             If Metricni_Sistem = True Then
-                Dim Temp_Vino As String = FormatNumber(Temp_C_A_Vino * 10, 2) & " dL"
-                Dim Temp_Pivo As String = FormatNumber(Temp_C_A_Pivo * 10, 2) & " dL"
-                Dim Temp_Zgano As String = FormatNumber(Temp_C_A_Zgano * 10, 2) & " dL"
-                .Label80.Text = Temp_Vino
-                .Label180.Text = Temp_Pivo
-                .Label181.Text = Temp_Zgano
+                .Label80.Text = FormatNumber(Temp_C_A_Vino * 10, 2) & " dL"
+                .Label180.Text = FormatNumber(Temp_C_A_Pivo * 10, 2) & " dL"
+                .Label181.Text = FormatNumber(Temp_C_A_Zgano * 10, 2) & " dL"
             Else
                 ' 33.814 is US fluid ounces per litre, applied straight to the litre value.
-                Dim Temp_Vino As String = FormatNumber(Temp_C_A_Vino * 33.814, 2) & " oz"
-                Dim Temp_Pivo As String = FormatNumber(Temp_C_A_Pivo * 33.814, 2) & " oz"
-                Dim Temp_Zgano As String = FormatNumber(Temp_C_A_Zgano * 33.814, 2) & " oz"
-                .Label80.Text = Temp_Vino
-                .Label180.Text = Temp_Pivo
-                .Label181.Text = Temp_Zgano
+                .Label80.Text = FormatNumber(Temp_C_A_Vino * 33.814, 2) & " oz"
+                .Label180.Text = FormatNumber(Temp_C_A_Pivo * 33.814, 2) & " oz"
+                .Label181.Text = FormatNumber(Temp_C_A_Zgano * 33.814, 2) & " oz"
             End If
             .Label80.Text = .Label80.Text & "  [" & FormatNumber((Temp_C_A_Vino * 1000) / Standardna_Pijaca, 1) & " " & Jezik.Sporocilo(155) & "]"
             .Label180.Text = .Label180.Text & "  [" & FormatNumber((Temp_C_A_Pivo * 1000) / Standardna_Pijaca, 1) & " " & Jezik.Sporocilo(155) & "]"
             .Label181.Text = .Label181.Text & "  [" & FormatNumber((Temp_C_A_Zgano * 1000) / Standardna_Pijaca, 1) & " " & Jezik.Sporocilo(155) & "]"
             If Metricni_Sistem = True Then
-                Dim Vmes_R As String = FormatNumber((Temp_C_A_Vino + Temp_C_A_Pivo + Temp_C_A_Zgano) * 10, 2) & " dL"
-                .Label213.Text = Vmes_R
+                .Label213.Text = FormatNumber((Temp_C_A_Vino + Temp_C_A_Pivo + Temp_C_A_Zgano) * 10, 2) & " dL"
             Else
-                Dim Vmes_R As String = FormatNumber(((Temp_C_A_Vino + Temp_C_A_Pivo + Temp_C_A_Zgano) * 33.814), 2) & " oz"
-                .Label213.Text = Vmes_R
+                .Label213.Text = FormatNumber(((Temp_C_A_Vino + Temp_C_A_Pivo + Temp_C_A_Zgano) * 33.814), 2) & " oz"
             End If
             .Label213.Text = .Label213.Text & "  [" & FormatNumber(((Temp_C_A_Vino + Temp_C_A_Pivo + Temp_C_A_Zgano) * 1000) / Standardna_Pijaca, 1) & " " & Jezik.Sporocilo(155) & "]"
             .Label171.Text = Jezik.Sporocilo(24) & ":"
@@ -170,29 +154,21 @@ Partial Module Statistike
             End If
             If Metricni_Sistem = True Then
                 ' The daily amounts are small, so they are shown in mL or oz with three decimals.
-                Dim Temp_Vino As String = FormatNumber(Temp_C_A_Vino * 1000, 3) & " mL"
-                Dim Temp_Pivo As String = FormatNumber(Temp_C_A_Pivo * 1000, 3) & " mL"
-                Dim Temp_Zgano As String = FormatNumber(Temp_C_A_Zgano * 1000, 3) & " mL"
-                .Label184.Text = Temp_Vino
-                .Label185.Text = Temp_Pivo
-                .Label186.Text = Temp_Zgano
+                .Label184.Text = FormatNumber(Temp_C_A_Vino * 1000, 3) & " mL"
+                .Label185.Text = FormatNumber(Temp_C_A_Pivo * 1000, 3) & " mL"
+                .Label186.Text = FormatNumber(Temp_C_A_Zgano * 1000, 3) & " mL"
             Else
-                Dim Temp_Vino As String = FormatNumber(Temp_C_A_Vino * 33.814, 3) & " oz"
-                Dim Temp_Pivo As String = FormatNumber(Temp_C_A_Pivo * 33.814, 3) & " oz"
-                Dim Temp_Zgano As String = FormatNumber(Temp_C_A_Zgano * 33.814, 3) & " oz"
-                .Label184.Text = Temp_Vino
-                .Label185.Text = Temp_Pivo
-                .Label186.Text = Temp_Zgano
+                .Label184.Text = FormatNumber(Temp_C_A_Vino * 33.814, 3) & " oz"
+                .Label185.Text = FormatNumber(Temp_C_A_Pivo * 33.814, 3) & " oz"
+                .Label186.Text = FormatNumber(Temp_C_A_Zgano * 33.814, 3) & " oz"
             End If
             .Label184.Text = .Label184.Text & "  [" & FormatNumber((Temp_C_A_Vino * 1000) / Standardna_Pijaca, 2) & " " & Jezik.Sporocilo(155) & "]"
             .Label185.Text = .Label185.Text & "  [" & FormatNumber((Temp_C_A_Pivo * 1000) / Standardna_Pijaca, 2) & " " & Jezik.Sporocilo(155) & "]"
             .Label186.Text = .Label186.Text & "  [" & FormatNumber((Temp_C_A_Zgano * 1000) / Standardna_Pijaca, 2) & " " & Jezik.Sporocilo(155) & "]"
             If Metricni_Sistem = True Then
-                Dim Vmes_R As String = FormatNumber((Temp_C_A_Vino + Temp_C_A_Pivo + Temp_C_A_Zgano) * 1000, 2) & " mL"
-                .Label216.Text = Vmes_R
+                .Label216.Text = FormatNumber((Temp_C_A_Vino + Temp_C_A_Pivo + Temp_C_A_Zgano) * 1000, 2) & " mL"
             Else
-                Dim Vmes_R As String = FormatNumber(((Temp_C_A_Vino + Temp_C_A_Pivo + Temp_C_A_Zgano) * 33.814), 3) & " oz"
-                .Label216.Text = Vmes_R
+                .Label216.Text = FormatNumber(((Temp_C_A_Vino + Temp_C_A_Pivo + Temp_C_A_Zgano) * 33.814), 3) & " oz"
             End If
             .Label216.Text = .Label216.Text & "  [" & FormatNumber(((Temp_C_A_Vino + Temp_C_A_Pivo + Temp_C_A_Zgano) * 1000) / Standardna_Pijaca, 2) & " " & Jezik.Sporocilo(155) & "]"
 
@@ -214,19 +190,13 @@ Partial Module Statistike
             Temp_C_A_Pivo = ((Popito_Maksimum_Vrstica("pivo") * Cisti_Alkohol_Pivo / 1000) / 0.785)
             Temp_C_A_Zgano = ((Popito_Maksimum_Vrstica("zgano") * Cisti_Alkohol_Zgano / 1000) / 0.785)
             If Metricni_Sistem = True Then
-                Dim Temp_Vino As String = FormatNumber(Temp_C_A_Vino * 10, 2) & " dL"
-                Dim Temp_Pivo As String = FormatNumber(Temp_C_A_Pivo * 10, 2) & " dL"
-                Dim Temp_Zgano As String = FormatNumber(Temp_C_A_Zgano * 10, 2) & " dL"
-                .Label203.Text = Temp_Vino
-                .Label204.Text = Temp_Pivo
-                .Label205.Text = Temp_Zgano
+                .Label203.Text = FormatNumber(Temp_C_A_Vino * 10, 2) & " dL"
+                .Label204.Text = FormatNumber(Temp_C_A_Pivo * 10, 2) & " dL"
+                .Label205.Text = FormatNumber(Temp_C_A_Zgano * 10, 2) & " dL"
             Else
-                Dim Temp_Vino As String = FormatNumber(Temp_C_A_Vino * 33.814, 3) & " oz"
-                Dim Temp_Pivo As String = FormatNumber(Temp_C_A_Pivo * 33.814, 3) & " oz"
-                Dim Temp_Zgano As String = FormatNumber(Temp_C_A_Zgano * 33.814, 3) & " oz"
-                .Label203.Text = Temp_Vino
-                .Label204.Text = Temp_Pivo
-                .Label205.Text = Temp_Zgano
+                .Label203.Text = FormatNumber(Temp_C_A_Vino * 33.814, 3) & " oz"
+                .Label204.Text = FormatNumber(Temp_C_A_Pivo * 33.814, 3) & " oz"
+                .Label205.Text = FormatNumber(Temp_C_A_Zgano * 33.814, 3) & " oz"
             End If
             .Label203.Text = .Label203.Text & "  [" & FormatNumber((Temp_C_A_Vino * 1000) / Standardna_Pijaca, 1) & " " & Jezik.Sporocilo(155) & "]"
             .Label204.Text = .Label204.Text & "  [" & FormatNumber((Temp_C_A_Pivo * 1000) / Standardna_Pijaca, 1) & " " & Jezik.Sporocilo(155) & "]"
@@ -236,11 +206,9 @@ Partial Module Statistike
                 ' values computed at 181-183, so it need not equal their sum. That column is
                 ' already in mL, so it is divided by 100 for dL, and at 209 it goes to
                 ' Standardna_Pijaca without the ×1000 used elsewhere.
-                Dim Vmes_R As String = FormatNumber(Popito_Maksimum_Vrstica("cisti_alkohol") / 100, 2) & " dL"
-                .Label218.Text = Vmes_R
+                .Label218.Text = FormatNumber(Popito_Maksimum_Vrstica("cisti_alkohol") / 100, 2) & " dL"
             Else
-                Dim Vmes_R As String = FormatNumber(Popito_Maksimum_Vrstica("cisti_alkohol") / 29.57, 2) & " oz"
-                .Label218.Text = Vmes_R
+                .Label218.Text = FormatNumber(Popito_Maksimum_Vrstica("cisti_alkohol") / 29.57, 2) & " oz"
             End If
             .Label218.Text = .Label218.Text & "  [" & FormatNumber(Popito_Maksimum_Vrstica("cisti_alkohol") / Standardna_Pijaca, 1) & " " & Jezik.Sporocilo(155) & "]"
 
@@ -271,19 +239,13 @@ Partial Module Statistike
             Temp_C_A_Pivo = CDec((((Povprecje_Pivo * 1000 * Cisti_Alkohol_Pivo) / 1000) / 0.785))
             Temp_C_A_Zgano = CDec((((Povprecje_Zgano * 1000 * Cisti_Alkohol_Zgano) / 1000) / 0.785))
             If Metricni_Sistem = True Then
-                Dim Temp_Vino As String = FormatNumber(Temp_C_A_Vino, 1) & " L"
-                Dim Temp_Pivo As String = FormatNumber(Temp_C_A_Pivo, 1) & " L"
-                Dim Temp_Zgano As String = FormatNumber(Temp_C_A_Zgano, 1) & " L"
-                .Label143.Text = Temp_Vino
-                .Label144.Text = Temp_Pivo
-                .Label145.Text = Temp_Zgano
+                .Label143.Text = FormatNumber(Temp_C_A_Vino, 1) & " L"
+                .Label144.Text = FormatNumber(Temp_C_A_Pivo, 1) & " L"
+                .Label145.Text = FormatNumber(Temp_C_A_Zgano, 1) & " L"
             Else
-                Dim Temp_Vino As String = FormatNumber(Temp_C_A_Vino * 2.113, 1) & " pt"
-                Dim Temp_Pivo As String = FormatNumber(Temp_C_A_Pivo * 2.113, 1) & " pt"
-                Dim Temp_Zgano As String = FormatNumber(Temp_C_A_Zgano * 2.113, 1) & " pt"
-                .Label143.Text = Temp_Vino
-                .Label144.Text = Temp_Pivo
-                .Label145.Text = Temp_Zgano
+                .Label143.Text = FormatNumber(Temp_C_A_Vino * 2.113, 1) & " pt"
+                .Label144.Text = FormatNumber(Temp_C_A_Pivo * 2.113, 1) & " pt"
+                .Label145.Text = FormatNumber(Temp_C_A_Zgano * 2.113, 1) & " pt"
             End If
             .Label143.Text = .Label143.Text & "  [" & FormatNumber((Temp_C_A_Vino * 1000) / Standardna_Pijaca, 2) & " " & Jezik.Sporocilo(155) & "]"
             .Label144.Text = .Label144.Text & "  [" & FormatNumber((Temp_C_A_Pivo * 1000) / Standardna_Pijaca, 2) & " " & Jezik.Sporocilo(155) & "]"
@@ -299,11 +261,9 @@ Partial Module Statistike
                 Temp_C_A_Skupaj = CDec((((((Vino_Skupaj / Stevilo_Let) * Cisti_Alkohol_Vino) / 1000) / 0.785) + ((((Pivo_Skupaj / Stevilo_Let) * Cisti_Alkohol_Pivo) / 1000 / 0.785)) + ((((Zgano_Skupaj / Stevilo_Let) * Cisti_Alkohol_Zgano) / 1000) / 0.785)))
             End If
             If Metricni_Sistem = True Then
-                Dim Temp_R As String = FormatNumber(Temp_C_A_Skupaj, 2) & " L"
-                .Label151.Text = Temp_R
+                .Label151.Text = FormatNumber(Temp_C_A_Skupaj, 2) & " L"
             Else
-                Dim Temp_R As String = FormatNumber(Temp_C_A_Skupaj * 2.113, 1) & " pt"
-                .Label151.Text = Temp_R
+                .Label151.Text = FormatNumber(Temp_C_A_Skupaj * 2.113, 1) & " pt"
             End If
             .Label151.Text = .Label151.Text & "  [" & FormatNumber((Temp_C_A_Skupaj * 1000) / Standardna_Pijaca, 1) & " " & Jezik.Sporocilo(155) & "]"
 
@@ -312,11 +272,9 @@ Partial Module Statistike
             ' rounded value, while Temp_C_A_Skupaj stays unrounded.
             Temp_C_A_Povprecje = FormatNumber(((((Povprecje_Vino * 1000 * Cisti_Alkohol_Vino) / 1000) / 0.785) + ((Povprecje_Pivo * 1000 * Cisti_Alkohol_Pivo) / 1000 / 0.785) + ((Povprecje_Zgano * 1000 * Cisti_Alkohol_Zgano) / 1000 / 0.785)), 2)
             If Metricni_Sistem = True Then
-                Dim Temp_R As String = FormatNumber(Temp_C_A_Povprecje, 2) & " L"
-                .Label149.Text = Temp_R
+                .Label149.Text = FormatNumber(Temp_C_A_Povprecje, 2) & " L"
             Else
-                Dim Temp_R As String = FormatNumber(Temp_C_A_Povprecje * 2.113, 1) & " pt"
-                .Label149.Text = Temp_R
+                .Label149.Text = FormatNumber(Temp_C_A_Povprecje * 2.113, 1) & " pt"
             End If
             .Label149.Text = .Label149.Text & "  [" & FormatNumber((Temp_C_A_Povprecje * 1000) / Standardna_Pijaca, 1) & " " & Jezik.Sporocilo(155) & "]"
 
