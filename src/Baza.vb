@@ -291,9 +291,9 @@ Znova:
             If Statistike.Metricni_Sistem = False Then
                 ' Non-metric input is scaled by 29.573 before storing, so the table keeps one
                 ' unit. For example, 12 becomes 354.876.
-                Vino = Convert.ToDouble(Vino) * 29.573
-                Pivo = Convert.ToDouble(Pivo) * 29.573
-                Zgano = Convert.ToDouble(Zgano) * 29.573
+                Vino = Vino * 29.573
+                Pivo = Pivo * 29.573
+                Zgano = Zgano * 29.573
             End If
 
             ' The entry goes into the table of its own date's year, which is created here if the

@@ -43,7 +43,7 @@ Public Class MAIN
         Nalozi_Combo_Leta()
         ToolStripComboBox1.SelectedItem = Date.Now.Year.ToString
         Osvezi_Nastavitve()
-        Nalozi_Seznam_Dni(CStr(ToolStripComboBox1.SelectedItem))
+        Nalozi_Seznam_Dni(ToolStripComboBox1.SelectedItem)
         Klikni_DataGrid()
         Zagon = False
     End Sub
@@ -60,7 +60,7 @@ Public Class MAIN
         ' This skips the reload and refresh that would otherwise run when the load sets
         ' SelectedItem.
         If Zagon = True Then Exit Sub
-        Nalozi_Seznam_Dni(CStr(ToolStripComboBox1.SelectedItem))
+        Nalozi_Seznam_Dni(ToolStripComboBox1.SelectedItem)
         DataGridView3_CellClick(ToolStripComboBox1, Nothing)
     End Sub
 
@@ -92,7 +92,7 @@ Public Class MAIN
             Label2.Text = FormatNumber(DataRowView_Seznam("vino") * 0.0338, 1) & " oz"
             Label6.Text = FormatNumber(DataRowView_Seznam("pivo") * 0.0338, 1) & " oz"
             Label7.Text = FormatNumber(DataRowView_Seznam("zgano") * 0.0338, 1) & " oz"
-            Label16.Text = FormatNumber((CDbl(Vino_Cisti + Pivo_Cisti + Zgano_Cisti) * 33.814), 1) & " oz"
+            Label16.Text = FormatNumber((Vino_Cisti + Pivo_Cisti + Zgano_Cisti) * 33.814, 1) & " oz"
         End If
         Label16.Text = Label16.Text & "  [" & DataRowView_Seznam("standardna_pijaca") & " " & Sporocilo(155) & "]"
 
@@ -126,14 +126,14 @@ Public Class MAIN
             Label25.Text = Sporocilo(38) & ": " & My.Settings.Prog_Dovoljen_Alkohol_Kri & " g/kg " & Sporocilo(36)
             ' Breath is blood × 0.48. A limit of 0.5 g/kg shows as 0.24 mg/L.
             Label27.Text = FormatNumber(Skupaj * 0.48, 2) & " mg/L " & Sporocilo(37)
-            Label26.Text = Sporocilo(38) & ": " & FormatNumber(CDbl(My.Settings.Prog_Dovoljen_Alkohol_Kri) * 0.48, 2) & " mg/L " & Sporocilo(37)
+            Label26.Text = Sporocilo(38) & ": " & FormatNumber(My.Settings.Prog_Dovoljen_Alkohol_Kri * 0.48, 2) & " mg/L " & Sporocilo(37)
         Else
             ' This branch shows the same numbers as the metric one with only the ‰ sign; nothing
             ' is converted.
             Label22.Text = FormatNumber(Skupaj, 2) & " ‰"
             Label25.Text = Sporocilo(38) & ": " & My.Settings.Prog_Dovoljen_Alkohol_Kri & " ‰"
             Label27.Text = FormatNumber(Skupaj * 0.48, 2) & " ‰"
-            Label26.Text = Sporocilo(38) & ": " & FormatNumber(CDbl(My.Settings.Prog_Dovoljen_Alkohol_Kri) * 0.48, 2) & " ‰"
+            Label26.Text = Sporocilo(38) & ": " & FormatNumber(My.Settings.Prog_Dovoljen_Alkohol_Kri * 0.48, 2) & " ‰"
 
         End If
 

@@ -41,9 +41,9 @@ Partial Module Statistike
             ' section. Each section overwrites them before use, so the standard-drink lines must
             ' stay after the block's own recalculation. Example: 100,000 mL with
             ' Cisti_Alkohol_Vino of 0.1 gives 100000 × 0.1 / 1000 / 0.785 ≈ 12.74 L.
-            Temp_C_A_Vino = CDec(((Vino_Skupaj * Cisti_Alkohol_Vino / 1000) / 0.785))
-            Temp_C_A_Pivo = CDec(((Pivo_Skupaj * Cisti_Alkohol_Pivo / 1000) / 0.785))
-            Temp_C_A_Zgano = CDec(((Zgano_Skupaj * Cisti_Alkohol_Zgano / 1000) / 0.785))
+            Temp_C_A_Vino = ((Vino_Skupaj * Cisti_Alkohol_Vino / 1000) / 0.785)
+            Temp_C_A_Pivo = ((Pivo_Skupaj * Cisti_Alkohol_Pivo / 1000) / 0.785)
+            Temp_C_A_Zgano = ((Zgano_Skupaj * Cisti_Alkohol_Zgano / 1000) / 0.785)
             If Metricni_Sistem = True Then
                 .Label140.Text = FormatNumber(Temp_C_A_Vino, 2) & " L"
                 .Label141.Text = FormatNumber(Temp_C_A_Pivo, 2) & " L"
@@ -90,9 +90,9 @@ Partial Module Statistike
             ' If Vnosi is zero, this block throws an exception in the CDec calls at the latest.
             ' Vnosi counts all entries in the shown range, so unlike the daily block this needs no
             ' division by Stevilo_Let.
-            Temp_C_A_Vino = CDec((((Vino_Skupaj / Vnosi) * Cisti_Alkohol_Vino / 1000) / 0.785))
-            Temp_C_A_Pivo = CDec((((Pivo_Skupaj / Vnosi) * Cisti_Alkohol_Pivo / 1000) / 0.785))
-            Temp_C_A_Zgano = CDec((((Zgano_Skupaj / Vnosi) * Cisti_Alkohol_Zgano / 1000) / 0.785))
+            Temp_C_A_Vino = (((Vino_Skupaj / Vnosi) * Cisti_Alkohol_Vino / 1000) / 0.785)
+            Temp_C_A_Pivo = (((Pivo_Skupaj / Vnosi) * Cisti_Alkohol_Pivo / 1000) / 0.785)
+            Temp_C_A_Zgano = (((Zgano_Skupaj / Vnosi) * Cisti_Alkohol_Zgano / 1000) / 0.785)
             If Metricni_Sistem = True Then
                 .Label80.Text = FormatNumber(Temp_C_A_Vino * 10, 2) & " dL"
                 .Label180.Text = FormatNumber(Temp_C_A_Pivo * 10, 2) & " dL"
@@ -124,9 +124,9 @@ Partial Module Statistike
             ' year gives 2.00 dL a day, or 6.76 oz at 0.2957 dL per oz. The pure alcohol takes the
             ' daily mL, the total divided by 365.
             If Skupne_Statistike = False Then
-                Temp_C_A_Vino = CDec((((Vino_Skupaj / 365) * Cisti_Alkohol_Vino / 1000) / 0.785))
-                Temp_C_A_Pivo = CDec((((Pivo_Skupaj / 365) * Cisti_Alkohol_Pivo / 1000) / 0.785))
-                Temp_C_A_Zgano = CDec((((Zgano_Skupaj / 365) * Cisti_Alkohol_Zgano / 1000) / 0.785))
+                Temp_C_A_Vino = (((Vino_Skupaj / 365) * Cisti_Alkohol_Vino / 1000) / 0.785)
+                Temp_C_A_Pivo = (((Pivo_Skupaj / 365) * Cisti_Alkohol_Pivo / 1000) / 0.785)
+                Temp_C_A_Zgano = (((Zgano_Skupaj / 365) * Cisti_Alkohol_Zgano / 1000) / 0.785)
                 If Metricni_Sistem = True Then
                     .Label21.Text = FormatNumber(Vino_Skupaj / 36500, 2) & " dL"
                     .Label19.Text = FormatNumber(Pivo_Skupaj / 36500, 2) & " dL"
@@ -139,9 +139,9 @@ Partial Module Statistike
             Else
                 ' This is the same per-year reduction as above, so the pure alcohol matches the
                 ' displayed daily amounts.
-                Temp_C_A_Vino = CDec((((((Vino_Skupaj / Stevilo_Let) / 365) * Cisti_Alkohol_Vino) / 1000) / 0.785))
-                Temp_C_A_Pivo = CDec((((((Pivo_Skupaj / Stevilo_Let) / 365) * Cisti_Alkohol_Pivo) / 1000) / 0.785))
-                Temp_C_A_Zgano = CDec((((((Zgano_Skupaj / Stevilo_Let) / 365) * Cisti_Alkohol_Zgano) / 1000) / 0.785))
+                Temp_C_A_Vino = (((((Vino_Skupaj / Stevilo_Let) / 365) * Cisti_Alkohol_Vino) / 1000) / 0.785)
+                Temp_C_A_Pivo = (((((Pivo_Skupaj / Stevilo_Let) / 365) * Cisti_Alkohol_Pivo) / 1000) / 0.785)
+                Temp_C_A_Zgano = (((((Zgano_Skupaj / Stevilo_Let) / 365) * Cisti_Alkohol_Zgano) / 1000) / 0.785)
                 If Metricni_Sistem = True Then
                     .Label21.Text = FormatNumber((Vino_Skupaj / Stevilo_Let) / 36500, 2) & " dL"
                     .Label19.Text = FormatNumber((Pivo_Skupaj / Stevilo_Let) / 36500, 2) & " dL"
@@ -235,9 +235,9 @@ Partial Module Statistike
             .Label146.Text = Jezik.Sporocilo(33) & ":"
             ' The ×1000 puts the litre average into mL, so the same formula as the mL totals
             ' applies.
-            Temp_C_A_Vino = CDec((((Povprecje_Vino * 1000 * Cisti_Alkohol_Vino) / 1000) / 0.785))
-            Temp_C_A_Pivo = CDec((((Povprecje_Pivo * 1000 * Cisti_Alkohol_Pivo) / 1000) / 0.785))
-            Temp_C_A_Zgano = CDec((((Povprecje_Zgano * 1000 * Cisti_Alkohol_Zgano) / 1000) / 0.785))
+            Temp_C_A_Vino = (((Povprecje_Vino * 1000 * Cisti_Alkohol_Vino) / 1000) / 0.785)
+            Temp_C_A_Pivo = (((Povprecje_Pivo * 1000 * Cisti_Alkohol_Pivo) / 1000) / 0.785)
+            Temp_C_A_Zgano = (((Povprecje_Zgano * 1000 * Cisti_Alkohol_Zgano) / 1000) / 0.785)
             If Metricni_Sistem = True Then
                 .Label143.Text = FormatNumber(Temp_C_A_Vino, 1) & " L"
                 .Label144.Text = FormatNumber(Temp_C_A_Pivo, 1) & " L"
@@ -256,9 +256,9 @@ Partial Module Statistike
                 ' shows the whole total. Label151, the sign test at 332 and Chart14 compare this
                 ' per-year value with the national average. Summing the three kinds over the whole
                 ' span would overstate the comparison by a factor of Stevilo_Let.
-                Temp_C_A_Skupaj = CDec(((Vino_Skupaj * Cisti_Alkohol_Vino / 1000) / 0.785) + ((Pivo_Skupaj * Cisti_Alkohol_Pivo / 1000) / 0.785) + ((Zgano_Skupaj * Cisti_Alkohol_Zgano / 1000) / 0.785))
+                Temp_C_A_Skupaj = ((Vino_Skupaj * Cisti_Alkohol_Vino / 1000) / 0.785) + ((Pivo_Skupaj * Cisti_Alkohol_Pivo / 1000) / 0.785) + ((Zgano_Skupaj * Cisti_Alkohol_Zgano / 1000) / 0.785)
             Else
-                Temp_C_A_Skupaj = CDec((((((Vino_Skupaj / Stevilo_Let) * Cisti_Alkohol_Vino) / 1000) / 0.785) + ((((Pivo_Skupaj / Stevilo_Let) * Cisti_Alkohol_Pivo) / 1000 / 0.785)) + ((((Zgano_Skupaj / Stevilo_Let) * Cisti_Alkohol_Zgano) / 1000) / 0.785)))
+                Temp_C_A_Skupaj = (((((Vino_Skupaj / Stevilo_Let) * Cisti_Alkohol_Vino) / 1000) / 0.785) + ((((Pivo_Skupaj / Stevilo_Let) * Cisti_Alkohol_Pivo) / 1000 / 0.785)) + ((((Zgano_Skupaj / Stevilo_Let) * Cisti_Alkohol_Zgano) / 1000) / 0.785))
             End If
             If Metricni_Sistem = True Then
                 .Label151.Text = FormatNumber(Temp_C_A_Skupaj, 2) & " L"
@@ -357,7 +357,7 @@ Partial Module Statistike
             With Statistike_Ogled.Chart1
                 .OpenData(COD.Values, 1, 2)
                 If Metricni_Sistem = True Then
-                    .Value(0, 0) = CDbl(Povprecje_Vino)
+                    .Value(0, 0) = Povprecje_Vino
                     If Skupne_Statistike = False Then
                         ' Rounding goes through current-culture text. FormatNumber may insert
                         ' group separators, which CDbl reads back under the same culture. In
@@ -371,7 +371,7 @@ Partial Module Statistike
                 Else
                     ' The average is in litres, so it is divided by 3.785. The user's total is in
                     ' mL, so it is divided by 3785.412. Both end up in gallons.
-                    .Value(0, 0) = CDbl(Povprecje_Vino / 3.785)
+                    .Value(0, 0) = Povprecje_Vino / 3.785
                     If Skupne_Statistike = False Then
                         .Value(0, 1) = CDbl(FormatNumber(Vino_Skupaj / 3785.412, 2))
                     Else
@@ -393,7 +393,7 @@ Partial Module Statistike
             With Statistike_Ogled.Chart2
                 .OpenData(COD.Values, 1, 2)
                 If Metricni_Sistem = True Then
-                    .Value(0, 0) = CDbl(Povprecje_Pivo)
+                    .Value(0, 0) = Povprecje_Pivo
                     If Skupne_Statistike = False Then
                         .Value(0, 1) = CDbl(FormatNumber(Pivo_Skupaj / 1000, 2))
                     Else
@@ -401,7 +401,7 @@ Partial Module Statistike
                     End If
                     .AxisY.Title.Text = "L"
                 Else
-                    .Value(0, 0) = CDbl(Povprecje_Pivo / 3.785)
+                    .Value(0, 0) = Povprecje_Pivo / 3.785
                     If Skupne_Statistike = False Then
                         .Value(0, 1) = CDbl(FormatNumber(Pivo_Skupaj / 3785.412, 2))
                     Else
@@ -423,7 +423,7 @@ Partial Module Statistike
             With Statistike_Ogled.Chart3
                 .OpenData(COD.Values, 1, 2)
                 If Metricni_Sistem = True Then
-                    .Value(0, 0) = CDbl(Povprecje_Zgano)
+                    .Value(0, 0) = Povprecje_Zgano
                     If Skupne_Statistike = False Then
                         .Value(0, 1) = CDbl(FormatNumber(Zgano_Skupaj / 1000, 2))
                     Else
@@ -431,7 +431,7 @@ Partial Module Statistike
                     End If
                     .AxisY.Title.Text = "L"
                 Else
-                    .Value(0, 0) = CDbl(Povprecje_Zgano / 3.785)
+                    .Value(0, 0) = Povprecje_Zgano / 3.785
                     If Skupne_Statistike = False Then
                         .Value(0, 1) = CDbl(FormatNumber(Zgano_Skupaj / 3785.412, 2))
                     Else
@@ -453,14 +453,14 @@ Partial Module Statistike
             With Statistike_Ogled.Chart14
                 .OpenData(COD.Values, 1, 2)
                 If Metricni_Sistem = True Then
-                    .Value(0, 0) = CDbl(Temp_C_A_Povprecje)
-                    .Value(0, 1) = CDbl(Temp_C_A_Skupaj)
+                    .Value(0, 0) = Temp_C_A_Povprecje
+                    .Value(0, 1) = Temp_C_A_Skupaj
                     .AxisY.Title.Text = "L"
                 Else
                     ' 2.113 is US pints per litre, the same factor used for the pure-alcohol
                     ' labels.
-                    .Value(0, 0) = CDbl(Temp_C_A_Povprecje * 2.113)
-                    .Value(0, 1) = CDbl(Temp_C_A_Skupaj * 2.113)
+                    .Value(0, 0) = Temp_C_A_Povprecje * 2.113
+                    .Value(0, 1) = Temp_C_A_Skupaj * 2.113
                     .AxisY.Title.Text = "pint"
                 End If
                 .SerLegBox = False
