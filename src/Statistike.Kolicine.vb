@@ -203,8 +203,8 @@ Partial Module Statistike
             .Label205.Text = .Label205.Text & "  [" & FormatNumber((Temp_C_A_Zgano * 1000) / Standardna_Pijaca, 1) & " " & Jezik.Sporocilo(155) & "]"
             If Metricni_Sistem = True Then
                 ' The total comes from the row's own cisti_alkohol column, not from the three
-                ' values computed at 181-183, so it need not equal their sum. That column is
-                ' already in mL, so it is divided by 100 for dL, and at 209 it goes to
+                ' values computed above, so it need not equal their sum. That column is already
+                ' in mL, so it is divided by 100 for dL, and for the standard drinks it goes to
                 ' Standardna_Pijaca without the ×1000 used elsewhere.
                 .Label218.Text = FormatNumber(Popito_Maksimum_Vrstica("cisti_alkohol") / 100, 2) & " dL"
             Else
@@ -252,8 +252,8 @@ Partial Module Statistike
             .Label145.Text = .Label145.Text & "  [" & FormatNumber((Temp_C_A_Zgano * 1000) / Standardna_Pijaca, 2) & " " & Jezik.Sporocilo(155) & "]"
 
             If Skupne_Statistike = False Then
-                ' In combined mode this is the per-year pure alcohol, unlike Label212 at 53, which
-                ' shows the whole total. Label151, the sign test at 332 and Chart14 compare this
+                ' In combined mode this is the per-year pure alcohol, unlike Label212, which shows
+                ' the whole total. Label151, the sign of Label154 and Chart14 compare this
                 ' per-year value with the national average. Summing the three kinds over the whole
                 ' span would overstate the comparison by a factor of Stevilo_Let.
                 Temp_C_A_Skupaj = ((Vino_Skupaj * Cisti_Alkohol_Vino / 1000) / 0.785) + ((Pivo_Skupaj * Cisti_Alkohol_Pivo / 1000) / 0.785) + ((Zgano_Skupaj * Cisti_Alkohol_Zgano / 1000) / 0.785)
@@ -268,7 +268,7 @@ Partial Module Statistike
             .Label151.Text = .Label151.Text & "  [" & FormatNumber((Temp_C_A_Skupaj * 1000) / Standardna_Pijaca, 1) & " " & Jezik.Sporocilo(155) & "]"
 
             ' FormatNumber returns text rounded to two decimals, so Temp_C_A_Povprecje holds that
-            ' rounded figure. The comparison at 332, the percentage at 337 and Chart14 all use the
+            ' rounded figure. The sign and the percentage of Label154 and Chart14 all use the
             ' rounded value, while Temp_C_A_Skupaj stays unrounded.
             Temp_C_A_Povprecje = FormatNumber(((((Povprecje_Vino * 1000 * Cisti_Alkohol_Vino) / 1000) / 0.785) + ((Povprecje_Pivo * 1000 * Cisti_Alkohol_Pivo) / 1000 / 0.785) + ((Povprecje_Zgano * 1000 * Cisti_Alkohol_Zgano) / 1000 / 0.785)), 2)
             If Metricni_Sistem = True Then
@@ -289,7 +289,7 @@ Partial Module Statistike
             .Label147.Text = Jezik.Sporocilo(79) & ":"
             .Label148.Text = Jezik.Sporocilo(86) & ":"
             .Label153.Text = Jezik.Sporocilo(84) & ":"
-            ' The widths are read after the captions are set at 283-285, so this must stay after
+            ' The widths are read after the captions just above are set, so this must stay after
             ' those assignments. The value column then starts 4 px past the widest caption.
             Dim Najdaljsa As Integer = 0
             If .Label147.Width > Najdaljsa Then Najdaljsa = .Label147.Width
