@@ -126,11 +126,9 @@ Module Baza
             rd = cmd.ExecuteReader()
 
             Dim Dan_S As Integer = 0
-            Dim Stevec As Integer = 0
             While rd.Read
                 Dim Insert_Row As DataRow
                 Insert_Row = Tabela_Seznam.NewRow()
-                Stevec += 1
                 For Each Col In Tabela_Seznam.Columns
                     ' Each column is filled by name from the reader, and Continue For moves on
                     ' once the column has a value.
@@ -246,9 +244,9 @@ Module Baza
     ''' "1.5". Non-numeric input throws.
     ''' </summary>
     Public Function Zamenjaj(ByVal Stevilka As String)
-        Dim Vnos As New TextBox
+        Dim Polje As New TextBox
 
-        With Vnos
+        With Polje
             .Text = Stevilka
             .Text = CDec(.Text)
 
@@ -266,9 +264,9 @@ Module Baza
     ''' Strips every single quote from the text, so "it's" is stored as "its".
     ''' </summary>
     Public Function Filtriraj_SQL(ByVal Vsebina As String)
-        Dim Vnos As New TextBox
+        Dim Polje As New TextBox
 
-        With Vnos
+        With Polje
             .Text = Vsebina
 Znova:
             For a As Integer = 0 To Len(.Text) - 1
@@ -377,7 +375,7 @@ Znova:
         Dim Kljuc As Microsoft.Win32.RegistryKey
         ' CreateSubKey opens the key or creates it empty. Its value names are read as dates.
         Kljuc = regKey.CreateSubKey("Software\VB and VBA Program Settings\Drink Prog\" & Leto)
-        Dim Array As System.Array = Kljuc.GetValueNames
+        Dim Datumi As System.Array = Kljuc.GetValueNames
         Kljuc.Close()
 
         Kljuc = regKey.CreateSubKey("Software\VB and VBA Program Settings\Drink Prog\Nastavitve")
@@ -385,9 +383,9 @@ Znova:
         ' The registry holds one total per drink for the year. Dividing it by the number of dated
         ' values gives every day the same share, so a total of 3000 over 100 dates gives 30 per
         ' day. With no dated values nothing is imported, and the divisor stays 1.
-        Dim Vino As Decimal = Kljuc.GetValue(Leto & "Vino") / Math.Max(Array.Length, 1)
-        Dim Pivo As Decimal = Kljuc.GetValue(Leto & "Pivo") / Math.Max(Array.Length, 1)
-        Dim Zgano As Decimal = Kljuc.GetValue(Leto & "Zgano") / Math.Max(Array.Length, 1)
+        Dim Vino As Decimal = Kljuc.GetValue(Leto & "Vino") / Math.Max(Datumi.Length, 1)
+        Dim Pivo As Decimal = Kljuc.GetValue(Leto & "Pivo") / Math.Max(Datumi.Length, 1)
+        Dim Zgano As Decimal = Kljuc.GetValue(Leto & "Zgano") / Math.Max(Datumi.Length, 1)
         Kljuc.Close()
 
         Kljuc = regKey.CreateSubKey("Software\VB and VBA Program Settings\Drink Prog\" & Leto)
@@ -400,10 +398,10 @@ Znova:
             conn.Open()
             cmd = conn.CreateCommand
 
-            For Dan As Integer = 0 To Array.Length - 1
-                Datum = Array(Dan)
+            For Dan As Integer = 0 To Datumi.Length - 1
+                Datum = Datumi(Dan)
                 Stevilka_dneva = Datum.DayOfWeek
-                Podatek = Kljuc.GetValue(Array(Dan))
+                Podatek = Kljuc.GetValue(Datumi(Dan))
 
                 ' The first character of each registry value is the stopnja digit and the rest is the
                 ' note. An empty value makes Remove throw.
@@ -419,7 +417,7 @@ Znova:
             conn.Close()
         End Try
 
-        MsgBox("Fertik - " & Array.Length & " vnosov", MsgBoxStyle.Information)
+        MsgBox("Fertik - " & Datumi.Length & " vnosov", MsgBoxStyle.Information)
     End Sub
 
     Public Sub Napolni_Seznam_z_SD(ByVal Skupni_Vnosi As Boolean)

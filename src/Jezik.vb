@@ -34,24 +34,23 @@ Module Jezik
 
 
         Try
-            Dim di As New IO.DirectoryInfo(Jezik_Mapa)
-            Dim diar1 As IO.FileInfo() = di.GetFiles
+            Dim Mapa As New IO.DirectoryInfo(Jezik_Mapa)
+            Dim Datoteke As IO.FileInfo() = Mapa.GetFiles
 
-            Dim dira As IO.FileInfo
+            Dim Datoteka As IO.FileInfo
             Dim Ime_Jezika As String = ""
-            Dim Jezikovna_Datoteka As String = ""
 
             Jezik_Ogled.ListView1.View = View.Tile
             Jezik_Ogled.ListView1.TileSize = New Size(182, 35)
             Jezik_Ogled.ListView1.LargeImageList = Jezik_Ogled.ImageList1
             ' Tile view shows subitems only for columns that exist, so two columns are added.
             Jezik_Ogled.ListView1.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {New System.Windows.Forms.ColumnHeader, New System.Windows.Forms.ColumnHeader})
-            For Each dira In diar1 'Zanka skozi vse datoteke.
+            For Each Datoteka In Datoteke 'Zanka skozi vse datoteke.
                 ' Only file names starting with "lang_" count, and the match is case-sensitive.
-                If dira.Name.StartsWith("lang_") Then
-                    Ime_Jezika = Preberi_Opis_Jezika(dira.FullName)
+                If Datoteka.Name.StartsWith("lang_") Then
+                    Ime_Jezika = Preberi_Opis_Jezika(Datoteka.FullName)
                     ' Subitem 1 holds the file name. All entries use image 0.
-                    Dim Vnos1 As New ListViewItem(New String() {Ime_Jezika, dira.Name}, 0)
+                    Dim Vnos1 As New ListViewItem(New String() {Ime_Jezika, Datoteka.Name}, 0)
                     Vnos1.Font = New Font("Tahoma", 9, FontStyle.Bold)
                     Vnos1.SubItems(1).Font = New Font("Tahoma", 8, FontStyle.Regular)
                     Jezik_Ogled.ListView1.Items.AddRange(New ListViewItem() {Vnos1})
@@ -78,15 +77,15 @@ Module Jezik
 
             rd = cmd.ExecuteReader
 
-            Dim javna_dic As String = ""
+            Dim Ime_Jezika As String = ""
             While rd.Read
                 ' Only the last row is kept. An empty Metadata table returns "".
-                javna_dic = Convert.ToString(rd.Item(rd.GetOrdinal("language_name")))
+                Ime_Jezika = Convert.ToString(rd.Item(rd.GetOrdinal("language_name")))
             End While
 
             rd.Close()
 
-            Return javna_dic
+            Return Ime_Jezika
 
         Catch ex As Exception
             MsgBox(Sporocilo(66) & System.Environment.NewLine & System.Environment.NewLine & ex.ToString, MsgBoxStyle.Critical)

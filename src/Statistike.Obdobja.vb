@@ -14,17 +14,17 @@ Partial Module Statistike
 
 
             'Poravnava številk v legendi
-            Dim orn As Integer = 0
+            Dim Najdaljsa As Integer = 0
             ' Widths are read only after the captions above are set, so any resizing from the new
             ' text is included.
-            If .Label131.Width > orn Then orn = .Label131.Width
-            If .Label130.Width > orn Then orn = .Label130.Width
-            If .Label133.Width > orn Then orn = .Label133.Width
-            If .Label135.Width > orn Then orn = .Label135.Width
+            If .Label131.Width > Najdaljsa Then Najdaljsa = .Label131.Width
+            If .Label130.Width > Najdaljsa Then Najdaljsa = .Label130.Width
+            If .Label133.Width > Najdaljsa Then Najdaljsa = .Label133.Width
+            If .Label135.Width > Najdaljsa Then Najdaljsa = .Label135.Width
 
             ' Count labels start 4 px right of the widest caption, so all four line up whatever
             ' the language.
-            .Label129.Left = .Label131.Left + orn + 4
+            .Label129.Left = .Label131.Left + Najdaljsa + 4
             .Label136.Left = .Label129.Left
             .Label137.Left = .Label129.Left
             .Label138.Left = .Label129.Left
