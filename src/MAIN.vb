@@ -1,4 +1,4 @@
-Imports ChartFX.Lite.Chart
+Imports SoftwareFX.ChartFX.Lite
 Imports System.Drawing.Printing
 Imports Microsoft.Win32
 Imports System.Management
