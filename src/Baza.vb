@@ -389,7 +389,6 @@ Znova:
         Kljuc.Close()
 
         Kljuc = regKey.CreateSubKey("Software\VB and VBA Program Settings\Drink Prog\" & Leto)
-        Dim Opis As String = ""
 
         Try
             If conn.State = ConnectionState.Open Then conn.Close()
